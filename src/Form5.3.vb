@@ -204,7 +204,7 @@ Partial Public Class Form5
     ''' <summary>
     ''' Starts in the collapsed 395 by 55 strip with "Hide" selected.
     ''' </summary>
-    Private Sub Form5_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub Form5_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Label64.Text = "Unknown"
         ComboBox22.Text = "Hide"
         Me.Width = 395
