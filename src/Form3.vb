@@ -40,6 +40,7 @@ Public Class Form3
         Label5.Text = path
         repqueryte = ReplaceQuery
         insqueryte = InsertQuery
+        sqloutput.Text = InsertQuery
     End Sub
 
     Private Sub sqlfile_Click(sender As Object, e As EventArgs) Handles sqlfile.Click
