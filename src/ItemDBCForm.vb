@@ -118,6 +118,44 @@ Public Class itemdbcform
     End Sub
 
 
+    ''' <summary>
+    ''' Writes the rows that Button1 loaded to item.csv, builds item.csv.dbc from them (the WDBC
+    ''' header, then eight 32-bit fields a record in the SELECT's column order, then a one-byte
+    ''' string block) and puts it in place as item.dbc.
+    ''' </summary>
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        Label2.Text = "Please Wait..."
+        Label2.ForeColor = Color.Red
+        Try
+            Dim itemsdbc As DataTable = resultitemname.DataSource
+            Dim lines As New List(Of String)
+            For Each row As DataRow In itemsdbc.Rows
+                lines.Add(String.Join(",", row.ItemArray))
+            Next
+            IO.File.WriteAllLines(pathcsv, lines)
+            Using dbc As New IO.BinaryWriter(IO.File.Create(pathdbc))
+                dbc.Write("WDBC".ToCharArray())
+                dbc.Write(CUInt(itemsdbc.Rows.Count))
+                dbc.Write(8UI)
+                dbc.Write(32UI)
+                dbc.Write(1UI)
+                For Each row As DataRow In itemsdbc.Rows
+                    For Each value In row.ItemArray
+                        dbc.Write(CInt(value))
+                    Next
+                Next
+                dbc.Write(CByte(0))
+            End Using
+            IO.File.Copy(pathdbc, pathdbcitem, True)
+            Label2.Text = "Completed"
+            Label2.ForeColor = Color.Lime
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            Label2.Text = "Failed"
+            Label2.ForeColor = Color.Red
+        End Try
+    End Sub
+
     Private Sub InfluenceButton1_Click(sender As Object, e As EventArgs) Handles InfluenceButton1.Click
 
         If (IO.Directory.Exists(folderpath)) Then
