@@ -29,7 +29,7 @@ Public Class preview
     ''' mouse down. For example, a press at screen (500,300) with the form at (400,250) gives X=100
     ''' and Y=50. Moving the cursor to (520,310) then places the form at (420,260).
     ''' </summary>
-    Private Sub Form1_MouseMove(sender As Object, e As MouseEventArgs) Handles MyBase.MouseMove, GeckoWebBrowser1.MouseDown
+    Private Sub Form1_MouseMove(sender As Object, e As MouseEventArgs) Handles MyBase.MouseMove, GeckoWebBrowser1.MouseMove
         If e.Button = Windows.Forms.MouseButtons.Left Then
             Point = MousePosition
             Point.X -= X
