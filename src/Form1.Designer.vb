@@ -136,6 +136,7 @@ Partial Class Form1
         Me.displayidbox.Name = "displayidbox"
         Me.displayidbox.Size = New System.Drawing.Size(180, 20)
         Me.displayidbox.TabIndex = 5
+        Me.displayidbox.Text = "0"
         '
         'Label4
         '
@@ -223,6 +224,7 @@ Partial Class Form1
         Me.TextBox22.Name = "TextBox22"
         Me.TextBox22.Size = New System.Drawing.Size(180, 20)
         Me.TextBox22.TabIndex = 15
+        Me.TextBox22.Text = "0"
         '
         'Label9
         '
@@ -239,6 +241,7 @@ Partial Class Form1
         Me.TextBox21.Name = "TextBox21"
         Me.TextBox21.Size = New System.Drawing.Size(180, 20)
         Me.TextBox21.TabIndex = 17
+        Me.TextBox21.Text = "0"
         '
         'Label10
         '
@@ -255,6 +258,7 @@ Partial Class Form1
         Me.InfluenceTextBox1.Name = "InfluenceTextBox1"
         Me.InfluenceTextBox1.Size = New System.Drawing.Size(180, 20)
         Me.InfluenceTextBox1.TabIndex = 19
+        Me.InfluenceTextBox1.Text = "0"
         '
         'Label11
         '
