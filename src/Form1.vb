@@ -52,7 +52,8 @@ Public Class Form1
         Form5.SellGold.Text = InfluenceTextBox7.Text
         Form5.SellSilver.Text = InfluenceTextBox6.Text
         Form5.SellCopper.Text = InfluenceTextBox5.Text
-        Form5.ItemColorHex.Text = If(resultcolorhex(ColorDialog1.Color) = "000000", "", "|cff" & resultcolorhex(ColorDialog1.Color))
+        Dim colorhex As String = resultcolorhex(ColorDialog1.Color)
+        Form5.ItemColorHex.Text = If(colorhex = "000000", "", "|cff" & colorhex)
         Form5.InventoryTypeName.Text = ComboBox22.Text
         Form5.InventoryType.Text = inventorytypeid(ComboBox22.SelectedIndex)
         Form5.typename.Text = ComboBox19.Text
