@@ -27,8 +27,7 @@ Namespace Global.Skybound.Gecko
 
         Public ReadOnly Property Url As Uri
             Get
-                If current < 0 Then Return Nothing
-                Return If(history(current).StartsWith("file:"), New Uri(history(current)), New Uri(IO.Path.GetFullPath(history(current))))
+                Return If(current < 0, Nothing, New Uri(IO.Path.GetFullPath(PagePath())))
             End Get
         End Property
 
@@ -56,10 +55,13 @@ Namespace Global.Skybound.Gecko
         Public Sub [Stop]()
         End Sub
 
+        ''' <summary>The current address as a file path; file: addresses are turned into their path.</summary>
+        Private Function PagePath() As String
+            Return If(history(current).StartsWith("file:"), New Uri(history(current)).LocalPath, history(current))
+        End Function
+
         Private Sub ShowPage()
-            Dim address As String = history(current)
-            If address.StartsWith("file:") Then address = New Uri(address).LocalPath
-            page.Text = IO.File.ReadAllText(address)
+            page.Text = IO.File.ReadAllText(PagePath())
             RaiseEvent DocumentCompleted(Me, EventArgs.Empty)
         End Sub
     End Class
