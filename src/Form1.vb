@@ -10,9 +10,16 @@ Public Class Form1
     ' Inventory type ids, in the order of ComboBox22's slot names.
     ReadOnly inventorytypeid() As Integer = {1, 3, 5, 10, 7, 9, 6, 8, 16, 4, 19, 20, 2, 11, 12, 13, 21, 17, 22, 14, 26, 15, 25, 28}
 
+    ''' <summary>The ten stat name boxes, in stat slot order.</summary>
+    Private ReadOnly Property statnameboxes As ComboBox()
+        Get
+            Return {ComboBox1, ComboBox2, ComboBox3, ComboBox4, ComboBox5, ComboBox6, ComboBox7, ComboBox8, ComboBox9, ComboBox10}
+        End Get
+    End Property
+
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim statnames() As Object = {"", "Mana", "Health", "Agility", "Strength", "Intellect", "Spirit", "Stamina", "Defense_Skill_Rating", "Dodge_Rating", "Parry_Rating", "Block_Rating", "Hit_Melee_Rating", "Hit_Ranged_Rating", "Hit_Spell_Rating", "Crit_Melee_Rating", "Crit_Ranged_Rating", "Crit_Spell_Rating", "Hit_Taken_Melee_Rating", "Hit_Taken_Ranged_Rating", "Hit_Taken_Spell_Rating", "Crit_Taken_Melee_Rating", "Crit_Taken_Ranged_Rating", "Crit_Taken_Spell_Rating", "Haste_Melee_Rating", "Haste_Ranged_Rating", "Haste_Spell_Rating", "Hit_Rating", "Crit_Rating", "Hit_Taken_Rating", "Crit_Taken_Rating", "Resilience_Rating", "Haste_Rating", "Expertise_Rating", "Attack_Power", "Ranged_Attack_Power", "Feral_Attack_Power", "Spell_Healing_Done", "Spell_Damage_Done", "Mana Regeneration", "Armor_Penetration_Rating", "Spell_Power", "Health_Regen", "Spell_Penetration", "Block_Value"}
-        For Each stat As ComboBox In {ComboBox1, ComboBox2, ComboBox3, ComboBox4, ComboBox5, ComboBox6, ComboBox7, ComboBox8, ComboBox9, ComboBox10}
+        For Each stat As ComboBox In statnameboxes
             stat.Items.AddRange(statnames)
         Next
         qualitybox.SelectedIndex = 1
@@ -36,7 +43,7 @@ Public Class Form1
         Form5.entry.Text = entrybox.Text
         Form5.DisplayID.Text = displayidbox.Text
         Form5.Quality.Text = qualitybox.SelectedIndex
-        Dim names() As ComboBox = {ComboBox1, ComboBox2, ComboBox3, ComboBox4, ComboBox5, ComboBox6, ComboBox7, ComboBox8, ComboBox9, ComboBox10}
+        Dim names() As ComboBox = statnameboxes
         Dim values() As TextBox = {TextBox1, TextBox2, TextBox3, TextBox4, TextBox5, TextBox6, TextBox7, TextBox8, TextBox9, TextBox10}
         Dim types() As Label = {Form5.t1, Form5.t2, Form5.t3, Form5.t4, Form5.t5, Form5.t6, Form5.t7, Form5.t8, Form5.t9, Form5.t10}
         Dim statvalues() As Label = {Form5.stat_value1, Form5.stat_value2, Form5.stat_value3, Form5.stat_value4, Form5.stat_value5, Form5.stat_value6, Form5.stat_value7, Form5.stat_value8, Form5.stat_value9, Form5.stat_value10}
