@@ -15,4 +15,16 @@ Public Class StartTests
                    Next
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub DonateClosesByItsClosePicture()
+        Ui.Run(Sub()
+                   Forms.Form1.Show()
+                   Forms.Form1.donatebutton.PerformClick()
+                   Dim window As donate = Forms.donate
+                   Assert.True(window.Visible)
+                   Item.Click(window.PictureBox49)
+                   Assert.True(window.IsDisposed)
+               End Sub)
+    End Sub
 End Class
