@@ -80,9 +80,14 @@ Public Class Form3
                 System.IO.Directory.CreateDirectory(Outputfile)
             End If
         End If
+        Err.Clear()
         Dim strfile As New System.IO.StreamWriter(Outputfile & cleanName & "-" & Form5.InventoryTypeName.Text & " .sql")
         strfile.Write(sqloutput.Text)
         strfile.Close()
+        If Err.Number <> 0 Then
+            MsgBox(cleanName & "-" & Form5.InventoryTypeName.Text & " .sql File could not be created in your : " & vbNewLine & Outputfile, MsgBoxStyle.Critical)
+            Exit Sub
+        End If
         MsgBox(cleanName & "-" & Form5.InventoryTypeName.Text & " .sql File Successfully created in your : " & vbNewLine & Outputfile & cleanName & "-" & Form5.InventoryTypeName.Text & " .sql")
     End Sub
 
@@ -269,9 +274,14 @@ Public Class Form3
                 System.IO.Directory.CreateDirectory(Outputfile)
             End If
         End If
+        Err.Clear()
         Dim strfile As New System.IO.StreamWriter(Outputfile & cleanName & "-" & Form5.InventoryTypeName.Text & " -CAN BE EXECUTED WITH ARMOR CREATOR SQL FUNCTION- .sql")
         strfile.Write(repqueryte)
         strfile.Close()
+        If Err.Number <> 0 Then
+            MsgBox(cleanName & "-" & Form5.InventoryTypeName.Text & " .sql File could not be created in your : " & vbNewLine & Outputfile, MsgBoxStyle.Critical)
+            Exit Sub
+        End If
         MsgBox(cleanName & "-" & Form5.InventoryTypeName.Text & " .sql File Successfully created in your : " & vbNewLine & Outputfile & cleanName & "-" & Form5.InventoryTypeName.Text & " -CAN BE EXECUTED WITH ARMOR CREATOR SQL FUNCTION- .sql")
     End Sub
 
@@ -292,9 +302,14 @@ Public Class Form3
                 System.IO.Directory.CreateDirectory(Outputfile)
             End If
         End If
+        Err.Clear()
         Dim strfile As New System.IO.StreamWriter(Outputfile & cleanName & "-" & Form5.InventoryTypeName.Text & " -CAN BE EXECUTED WITH ARMOR CREATOR SQL FUNCTION- .sql")
         strfile.Write(insqueryte)
         strfile.Close()
+        If Err.Number <> 0 Then
+            MsgBox(cleanName & "-" & Form5.InventoryTypeName.Text & " .sql File could not be created in your : " & vbNewLine & Outputfile, MsgBoxStyle.Critical)
+            Exit Sub
+        End If
         MsgBox(cleanName & "-" & Form5.InventoryTypeName.Text & " .sql File Successfully created in your : " & vbNewLine & Outputfile & cleanName & "-" & Form5.InventoryTypeName.Text & " -CAN BE EXECUTED WITH ARMOR CREATOR SQL FUNCTION- .sql")
     End Sub
 

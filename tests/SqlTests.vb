@@ -104,4 +104,18 @@ Public Class SqlTests
         Assert.StartsWith("REPLACE INTO item_template", File.ReadAllText(Path.Combine(folder, "FiledPlate-Chest -CAN BE EXECUTED WITH ARMOR CREATOR SQL FUNCTION- .sql")))
         Assert.Equal(3, Ui.Messages.Count)
     End Sub
+
+    <Fact>
+    Public Sub SqlFileThatCannotBeWrittenIsReported()
+        Dim blocked As String = Path.Combine(Application.StartupPath, "GeneratedSQL", "BlockedPlate-Chest .sql")
+        If File.Exists(blocked) Then File.Delete(blocked)
+        Directory.CreateDirectory(blocked)
+        Ui.Run(Sub()
+                   OpenSql("BlockedPlate")
+                   Forms.Form3.sqlfile.PerformClick()
+                   Forms.Form3.Close()
+               End Sub)
+        Directory.Delete(blocked)
+        Assert.Contains("could not be created", Ui.Messages.Single())
+    End Sub
 End Class
