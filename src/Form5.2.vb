@@ -1197,7 +1197,7 @@ Partial Public Class Form5
         Me.dmg_min2.AutoSize = True
         Me.dmg_min2.Font = New System.Drawing.Font("Palatino Linotype", 9.75!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.dmg_min2.ForeColor = System.Drawing.Color.White
-        Me.dmg_min2.Location = New System.Drawing.Point(174, 245)
+        Me.dmg_min2.Location = New System.Drawing.Point(174, 405)
         Me.dmg_min2.Name = "dmg_min2"
         Me.dmg_min2.Size = New System.Drawing.Size(15, 18)
         Me.dmg_min2.TabIndex = 213
@@ -1208,7 +1208,7 @@ Partial Public Class Form5
         Me.dmg_max1.AutoSize = True
         Me.dmg_max1.Font = New System.Drawing.Font("Palatino Linotype", 9.75!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.dmg_max1.ForeColor = System.Drawing.Color.White
-        Me.dmg_max1.Location = New System.Drawing.Point(174, 405)
+        Me.dmg_max1.Location = New System.Drawing.Point(174, 245)
         Me.dmg_max1.Name = "dmg_max1"
         Me.dmg_max1.Size = New System.Drawing.Size(15, 18)
         Me.dmg_max1.TabIndex = 212
@@ -1306,7 +1306,7 @@ Partial Public Class Form5
         Me.Label21.Name = "Label21"
         Me.Label21.Size = New System.Drawing.Size(130, 13)
         Me.Label21.TabIndex = 203
-        Me.Label21.Text = "Minimum Damage 1 :"
+        Me.Label21.Text = "Minimum Damage 2 :"
         '
         'Label1
         '

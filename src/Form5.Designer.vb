@@ -1143,7 +1143,7 @@ Partial Class Form5
         Me.Label39.Name = "Label39"
         Me.Label39.Size = New System.Drawing.Size(115, 13)
         Me.Label39.TabIndex = 224
-        Me.Label39.Text = "Minimum Damage 2 :"
+        Me.Label39.Text = "Maximum Damage 1 :"
         '
         'PictureBox6
         '

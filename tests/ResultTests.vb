@@ -68,4 +68,17 @@ Public Class ResultTests
                    result.Close()
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub DamageValuesStandInTheirBlockBesideTheirCaptions()
+        Ui.Run(Sub()
+                   Dim result As Form5 = Forms.Form5
+                   For Each damage In {(result.dmg_min1, "Minimum Damage 1 :"), (result.dmg_max1, "Maximum Damage 1 :"), (result.dmg_min2, "Minimum Damage 2 :"), (result.dmg_max2, "Maximum Damage 2 :")}
+                       Dim caption As Control = result.pick3.Controls.Cast(Of Control).Single(Function(c) c.Left = 12 AndAlso c.Top = damage.Item1.Top + 3)
+                       Assert.Equal(damage.Item2, caption.Text)
+                       Assert.Equal(damage.Item2.EndsWith("2 :"), damage.Item1.Top > result.Label12.Top)
+                   Next
+                   result.Close()
+               End Sub)
+    End Sub
 End Class
