@@ -9,8 +9,9 @@ Public Class SettingsForm
             If fci.Exists Then
                 Dim FilelenghtK As Double = fci.Length / 1024
                 ' The text box value is converted to a number for this comparison. For example,
-                ' 30720 bytes is 30 kb, which is over a limit of 20, so the log is emptied.
-                If FilelenghtK > InfluenceTextBox1.Text Then
+                ' 30720 bytes is 30 kb, which is over a limit of 20, so the log is emptied. A box
+                ' that holds no number leaves the log as it is.
+                If IsNumeric(InfluenceTextBox1.Text) AndAlso FilelenghtK > CDbl(InfluenceTextBox1.Text) Then
                     File.WriteAllText(LogsPath, "")
                 End If
             Else

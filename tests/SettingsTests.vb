@@ -57,6 +57,9 @@ Public Class SettingsTests
                         End Sub
             apply("3")
             Assert.Equal(3000, New FileInfo(logs).Length)
+            apply("")
+            Assert.Equal(3000, New FileInfo(logs).Length)
+            Assert.Equal("Size = ", File.ReadAllLines(settings)(16))
             apply("2")
             Assert.Equal(0, New FileInfo(logs).Length)
             File.Delete(logs)
