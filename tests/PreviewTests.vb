@@ -76,4 +76,23 @@ Public Class PreviewTests
                    window.Close()
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub DraggingOverTheBrowserMovesTheWindow()
+        Dim mouse = Sub(control As Control, handler As String) GetType(Control).GetMethod(handler, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(control, {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
+        Ui.Run(Sub()
+                   Forms.preview.Close()
+                   Item.Fill("Dragged Plate", Color.Red)
+                   Forms.Form1.previewbutton.PerformClick()
+                   Dim window As preview = Forms.preview
+                   window.Location = New Point(100, 100)
+                   Cursor.Position = New Point(130, 110)
+                   mouse(window.GeckoWebBrowser1, "OnMouseDown")
+                   Assert.Equal(New Point(100, 100), window.Location)
+                   Cursor.Position = New Point(200, 150)
+                   mouse(window.GeckoWebBrowser1, "OnMouseMove")
+                   Assert.Equal(New Point(170, 140), window.Location)
+                   window.Close()
+               End Sub)
+    End Sub
 End Class
