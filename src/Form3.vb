@@ -112,15 +112,15 @@ Public Class Form3
 
         If Form1.InfluenceTextBox31.Text = "" Then
             Form1.InfluenceTextBox31.Text = "3306"
-            If Form1.InfluenceTextBox30.Text = "" Then
-                Form1.InfluenceTextBox30.Text = "localhost"
-                If Form1.InfluenceTextBox34.Text = "" Then
-                    Form1.InfluenceTextBox34.Text = "world"
-                    If Form1.InfluenceTextBox32.Text = "" Then
-                        Form1.InfluenceTextBox32.Text = "root"
-                    End If
-                End If
-            End If
+        End If
+        If Form1.InfluenceTextBox30.Text = "" Then
+            Form1.InfluenceTextBox30.Text = "localhost"
+        End If
+        If Form1.InfluenceTextBox34.Text = "" Then
+            Form1.InfluenceTextBox34.Text = "world"
+        End If
+        If Form1.InfluenceTextBox32.Text = "" Then
+            Form1.InfluenceTextBox32.Text = "root"
         End If
         Dim builder As New MySqlConnectionStringBuilder
 
@@ -151,7 +151,7 @@ Public Class Form3
                 oWrite.Close()
                 If Form5.entry.Text = "(SELECT MAX( entry )+1 FROM item_template cust)" Then
                     conn = New MySqlConnection
-                    conn.ConnectionString = "server=" & Form1.InfluenceTextBox30.Text & ";Port=" & Form1.InfluenceTextBox31.Text & "; user id=" & Form1.InfluenceTextBox32.Text & "; password=" & Form1.InfluenceTextBox33.Text & "; database=" & Form1.InfluenceTextBox34.Text & ""
+                    conn.ConnectionString = builder.ConnectionString
 
                     Try
                         conn.Open()
@@ -161,6 +161,8 @@ Public Class Form3
                         Item_Information.Show()
                     Catch ex As MySqlException
                         MessageBox.Show(ex.Message)
+                    Finally
+                        conn.Dispose()
                     End Try
                 End If
                 Return
@@ -190,15 +192,15 @@ Public Class Form3
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         If Form1.InfluenceTextBox31.Text = "" Then
             Form1.InfluenceTextBox31.Text = "3306"
-            If Form1.InfluenceTextBox30.Text = "" Then
-                Form1.InfluenceTextBox30.Text = "localhost"
-                If Form1.InfluenceTextBox34.Text = "" Then
-                    Form1.InfluenceTextBox34.Text = "world"
-                    If Form1.InfluenceTextBox32.Text = "" Then
-                        Form1.InfluenceTextBox32.Text = "root"
-                    End If
-                End If
-            End If
+        End If
+        If Form1.InfluenceTextBox30.Text = "" Then
+            Form1.InfluenceTextBox30.Text = "localhost"
+        End If
+        If Form1.InfluenceTextBox34.Text = "" Then
+            Form1.InfluenceTextBox34.Text = "world"
+        End If
+        If Form1.InfluenceTextBox32.Text = "" Then
+            Form1.InfluenceTextBox32.Text = "root"
         End If
         Dim builder As New MySqlConnectionStringBuilder
 
@@ -229,7 +231,7 @@ Public Class Form3
                 oWrite.Close()
                 If Form5.entry.Text = "(SELECT MAX( entry )+1 FROM item_template cust)" Then
                     conn = New MySqlConnection
-                    conn.ConnectionString = "server=" & Form1.InfluenceTextBox30.Text & ";Port=" & Form1.InfluenceTextBox31.Text & "; user id=" & Form1.InfluenceTextBox32.Text & "; password=" & Form1.InfluenceTextBox33.Text & "; database=" & Form1.InfluenceTextBox34.Text & ""
+                    conn.ConnectionString = builder.ConnectionString
 
                     Try
                         conn.Open()
@@ -239,6 +241,8 @@ Public Class Form3
                         Item_Information.Show()
                     Catch ex As MySqlException
                         MessageBox.Show(ex.Message)
+                    Finally
+                        conn.Dispose()
                     End Try
                 End If
                 Return

@@ -15,6 +15,7 @@ Public Class Form6
         Dim response As HttpWebResponse = request.GetResponse()
         Dim reader As StreamReader = New StreamReader(response.GetResponseStream)
         Dim aa = reader.ReadToEnd()
+        response.Close()
         InfluenceTextBox1.Text = aa
     End Sub
 

@@ -50,6 +50,7 @@ Public Class itemdbcform
             MySql = "Connection Unvailable."
 
         End Try
+        connectionmysql.Dispose()
 
         MsgBox("In Order to Create a Custom Patch for your server you need to follow this steps :" & vbCrLf & vbCrLf _
          & "1. Checking connection to your database :" + MySql _
