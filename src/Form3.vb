@@ -6,7 +6,7 @@ Imports MySql.Data.MySqlClient
 Imports System.IO
 Public Class Form3
 
-    Private Sub Form4_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
+    Private Sub Form3_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
         If e.Button = Windows.Forms.MouseButtons.Left Then
             Point = Control.MousePosition
             Point.X = Point.X - X
@@ -15,7 +15,7 @@ Public Class Form3
         End If
     End Sub
 
-    Private Sub Form4_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub Form3_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         X = Control.MousePosition.X - Location.X
         Y = Control.MousePosition.Y - Location.Y
     End Sub

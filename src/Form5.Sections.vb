@@ -6,7 +6,7 @@ Partial Public Class Form5
     ''' not e.Location, so the offset taken at MouseDown stays valid wherever the form has moved.
     ''' Only a left-button drag moves the window.
     ''' </summary>
-    Private Sub Form1_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles PictureBox2.MouseMove
+    Private Sub PictureBox2_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles PictureBox2.MouseMove
         If e.Button = Windows.Forms.MouseButtons.Left Then
             Point = MousePosition
             ' Subtracting the grab offset keeps the same point of the form under the cursor. With
@@ -21,7 +21,7 @@ Partial Public Class Form5
     ''' <summary>
     ''' Runs on any mouse button, so the offset is always fresh before the next left-button move.
     ''' </summary>
-    Private Sub Form1_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles PictureBox2.MouseDown
+    Private Sub PictureBox2_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles PictureBox2.MouseDown
         X = MousePosition.X - Location.X
         Y = MousePosition.Y - Location.Y
     End Sub

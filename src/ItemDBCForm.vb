@@ -19,7 +19,7 @@ Public Class itemdbcform
     Dim pathdbcitem As String = Application.StartupPath & "\PATCH\item.dbc"
 
 
-    Private Sub Form1_MouseMove(sender As Object, e As MouseEventArgs) Handles MyBase.MouseMove
+    Private Sub itemdbcform_MouseMove(sender As Object, e As MouseEventArgs) Handles MyBase.MouseMove
         If e.Button = Windows.Forms.MouseButtons.Left Then
             Point = MousePosition
             Point.X -= X
@@ -28,7 +28,7 @@ Public Class itemdbcform
         End If
     End Sub
 
-    Private Sub Form1_MouseDown(sender As Object, e As MouseEventArgs) Handles MyBase.MouseDown
+    Private Sub itemdbcform_MouseDown(sender As Object, e As MouseEventArgs) Handles MyBase.MouseDown
         ' Keeps the cursor's offset from the form corner. A form at (100,100) pressed at (130,110)
         ' gives X=30, Y=10; dragging to (200,150) then moves the form to (170,140).
         X = MousePosition.X - Me.Location.X

@@ -1,6 +1,6 @@
 Public Class donate
 
-    Private Sub Form1_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
+    Private Sub donate_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
         If e.Button = MouseButtons.Left Then
             ' Subtracting the grab offset keeps that point under the cursor; only drags started on
             ' the form's own background move it.
@@ -11,7 +11,7 @@ Public Class donate
         End If
     End Sub
 
-    Private Sub Form1_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub donate_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         ' Offset of the cursor from the window's top-left corner, e.g. window at (100,100) and
         ' click at (130,110) gives (30,10).
         X = MousePosition.X - Me.Location.X

@@ -29,7 +29,7 @@ Public Class preview
     ''' mouse down. For example, a press at screen (500,300) with the form at (400,250) gives X=100
     ''' and Y=50. Moving the cursor to (520,310) then places the form at (420,260).
     ''' </summary>
-    Private Sub Form1_MouseMove(sender As Object, e As MouseEventArgs) Handles MyBase.MouseMove, GeckoWebBrowser1.MouseMove
+    Private Sub preview_MouseMove(sender As Object, e As MouseEventArgs) Handles MyBase.MouseMove, GeckoWebBrowser1.MouseMove
         If e.Button = Windows.Forms.MouseButtons.Left Then
             Point = MousePosition
             Point.X -= X
@@ -41,7 +41,7 @@ Public Class preview
     ''' Captures the cursor offset that the drag handler subtracts. Without it, the form's corner
     ''' would jump to the cursor.
     ''' </summary>
-    Private Sub Form1_MouseDown(sender As Object, e As MouseEventArgs) Handles MyBase.MouseDown, GeckoWebBrowser1.MouseDown
+    Private Sub preview_MouseDown(sender As Object, e As MouseEventArgs) Handles MyBase.MouseDown, GeckoWebBrowser1.MouseDown
         X = MousePosition.X - Me.Location.X
         Y = MousePosition.Y - Me.Location.Y
     End Sub
