@@ -21,15 +21,11 @@ Public Class Form3
     End Sub
     Dim Point As Point = New Point
     Dim X, Y As Integer
-    Dim repqueryte, insqueryte As String
     Private Sub Form3_Closing(sender As Object, e As ComponentModel.CancelEventArgs) Handles Me.Closing
         Form1.Enabled = True
     End Sub
 
-    Public Property Outputsql As Object
     Dim conn As MySqlConnection
-    Dim command As MySqlCommand
-    Dim maxentry1 As String
 
     Dim InsertQuery = "INSERT INTO item_template (entry, displayid, Name, description, allowableclass, allowablerace, delay, requiredlevel, itemlevel, maxcount, dmg_type1, dmg_type2, armor, itemset, quality, flags, dmg_min1, dmg_min2, dmg_max1, dmg_max2, class, subclass, socketbonus, socketcolor_1, socketcolor_2, socketcolor_3, fire_res, holy_res, nature_res, shadow_res, frost_res, arcane_res, statscount, inventorytype, stat_type1, stat_type2, stat_type3, stat_type4, stat_type5, stat_type6, stat_type7, stat_type8, stat_type9, stat_type10, stat_value1, stat_value2, stat_value3, stat_value4, stat_value5, stat_value6, stat_value7, stat_value8, stat_value9, stat_value10, buyprice, sellprice, buycount, maxdurability, duration, block, bonding, spellid_1, spelltrigger_1, spellcharges_1, spellcooldown_1, spellid_2, spelltrigger_2, spellcharges_2, spellcooldown_2, spellid_3, spelltrigger_3, spellcharges_3, spellcooldown_3, spellid_4, spelltrigger_4, spellcharges_4, spellcooldown_4, spellid_5, spelltrigger_5, spellcharges_5, spellcooldown_5, FlagsExtra, ContainerSlots) VALUES " & vbCrLf & "(" & Form5.entry.Text & ", " & Form5.DisplayID.Text & ", " & Form1.opencentes.Text & Form5.ItemColorHex.Text & Form5.itemname.Text & Form1.opencentes.Text & ", " & Form1.opencentes.Text & Form5.itemDescription.Text & Form1.opencentes.Text & ", " & Form1.opencentes.Text & Form5.AllowableClass.Text & Form1.opencentes.Text & ", " & Form1.opencentes.Text & Form5.AllowableRace.Text & Form1.opencentes.Text & ", " & Form5.delay.Text & ", " & Form5.RequiredLevel.Text & ", " & Form5.ItemLevel.Text & ", " & Form5.maxcount.Text & ", " & Form5.dmg_type1.Text & ", " & Form5.dmg_type2.Text & ", " & Form5.Armor.Text & ", " & Form5.itemset.Text & ", " & Form5.Quality.Text & ", " & Form5.Flags.Text & ", " & Form5.dmg_min1.Text & ", " & Form5.dmg_min2.Text & ", " & Form5.dmg_max1.Text & ", " & Form5.dmg_max2.Text & ", " & Form5.class_id.Text & ", " & Form5.subclass_id.Text & ", " & Form5.socketBonus.Text & ", " & Form5.socketColor_1.Text & ", " & Form5.socketColor_2.Text & ", " & Form5.socketColor_3.Text & ", " & Form5.fire_res.Text & ", " & Form5.holy_res.Text & ", " & Form5.nature_res.Text & ", " & Form5.shadow_res.Text & ", " & Form5.frost_res.Text & ", " & Form5.arcane_res.Text & ", " & Form5.StatsCount.Text & ", " & Form5.InventoryType.Text & ", " & Form5.stat_type1.Text & ", " & Form5.stat_type2.Text & ", " & Form5.stat_type3.Text & ", " & Form5.stat_type4.Text & ", " & Form5.stat_type5.Text & ", " & Form5.stat_type6.Text & ", " & Form5.stat_type7.Text & ", " & Form5.stat_type8.Text & ", " & Form5.stat_type9.Text & ", " & Form5.stat_type10.Text & ", " & Form5.stat_value1.Text & ", " & Form5.stat_value2.Text & ", " & Form5.stat_value3.Text & ", " & Form5.stat_value4.Text & ", " & Form5.stat_value5.Text & ", " & Form5.stat_value6.Text & ", " & Form5.stat_value7.Text & ", " & Form5.stat_value8.Text & ", " & Form5.stat_value9.Text & ", " & Form5.stat_value10.Text & ", " & Form5.buyPrice.Text & ", " & Form5.SellPrice.Text & ", " & Form5.BuyCount.Text & ", " & Form5.MaxDurability.Text & ", " & Form5.duration.Text & ", " & Form5.block.Text & ", " & Form5.bonding.Text & ", " & Form5.spellid_1.Text & ", " & Form5.spelltrigger_1.Text & ", " & Form5.spellcharges_1.Text & ", " & Form5.spellcooldown_1.Text & ", " & Form5.spellid_2.Text & ", " & Form5.spelltrigger_2.Text & ", " & Form5.spellcharges_2.Text & ", " & Form5.spellcooldown_2.Text & ", " & Form5.spellid_3.Text & ", " & Form5.spelltrigger_3.Text & ", " & Form5.spellcharges_3.Text & ", " & Form5.spellcooldown_3.Text & ", " & Form5.spellid_4.Text & ", " & Form5.spelltrigger_4.Text & ", " & Form5.spellcharges_4.Text & ", " & Form5.spellcooldown_4.Text & ", " & Form5.spellid_5.Text & ", " & Form5.spelltrigger_5.Text & ", " & Form5.spellcharges_5.Text & ", " & Form5.spellcooldown_5.Text & ", " & Form5.FlagsExtra.Text & ", " & Form5.ContainerSlots.Text & ");"
     Dim ReplaceQuery = "REPLACE INTO item_template (entry, displayid, Name, description, allowableclass, allowablerace, delay, requiredlevel, itemlevel, maxcount, dmg_type1, dmg_type2, armor, itemset, quality, flags, dmg_min1, dmg_min2, dmg_max1, dmg_max2, class, subclass, socketbonus, socketcolor_1, socketcolor_2, socketcolor_3, fire_res, holy_res, nature_res, shadow_res, frost_res, arcane_res, statscount, inventorytype, stat_type1, stat_type2, stat_type3, stat_type4, stat_type5, stat_type6, stat_type7, stat_type8, stat_type9, stat_type10, stat_value1, stat_value2, stat_value3, stat_value4, stat_value5, stat_value6, stat_value7, stat_value8, stat_value9, stat_value10, buyprice, sellprice, buycount, maxdurability, duration, block, bonding, spellid_1, spelltrigger_1, spellcharges_1, spellcooldown_1, spellid_2, spelltrigger_2, spellcharges_2, spellcooldown_2, spellid_3, spelltrigger_3, spellcharges_3, spellcooldown_3, spellid_4, spelltrigger_4, spellcharges_4, spellcooldown_4, spellid_5, spelltrigger_5, spellcharges_5, spellcooldown_5, FlagsExtra, ContainerSlots) VALUES " & vbCrLf & "(" & Form5.entry.Text & ", " & Form5.DisplayID.Text & ", " & Form1.opencentes.Text & Form5.ItemColorHex.Text & Form5.itemname.Text & Form1.opencentes.Text & ", " & Form1.opencentes.Text & Form5.itemDescription.Text & Form1.opencentes.Text & ", " & Form1.opencentes.Text & Form5.AllowableClass.Text & Form1.opencentes.Text & ", " & Form1.opencentes.Text & Form5.AllowableRace.Text & Form1.opencentes.Text & ", " & Form5.delay.Text & ", " & Form5.RequiredLevel.Text & ", " & Form5.ItemLevel.Text & ", " & Form5.maxcount.Text & ", " & Form5.dmg_type1.Text & ", " & Form5.dmg_type2.Text & ", " & Form5.Armor.Text & ", " & Form5.itemset.Text & ", " & Form5.Quality.Text & ", " & Form5.Flags.Text & ", " & Form5.dmg_min1.Text & ", " & Form5.dmg_min2.Text & ", " & Form5.dmg_max1.Text & ", " & Form5.dmg_max2.Text & ", " & Form5.class_id.Text & ", " & Form5.subclass_id.Text & ", " & Form5.socketBonus.Text & ", " & Form5.socketColor_1.Text & ", " & Form5.socketColor_2.Text & ", " & Form5.socketColor_3.Text & ", " & Form5.fire_res.Text & ", " & Form5.holy_res.Text & ", " & Form5.nature_res.Text & ", " & Form5.shadow_res.Text & ", " & Form5.frost_res.Text & ", " & Form5.arcane_res.Text & ", " & Form5.StatsCount.Text & ", " & Form5.InventoryType.Text & ", " & Form5.stat_type1.Text & ", " & Form5.stat_type2.Text & ", " & Form5.stat_type3.Text & ", " & Form5.stat_type4.Text & ", " & Form5.stat_type5.Text & ", " & Form5.stat_type6.Text & ", " & Form5.stat_type7.Text & ", " & Form5.stat_type8.Text & ", " & Form5.stat_type9.Text & ", " & Form5.stat_type10.Text & ", " & Form5.stat_value1.Text & ", " & Form5.stat_value2.Text & ", " & Form5.stat_value3.Text & ", " & Form5.stat_value4.Text & ", " & Form5.stat_value5.Text & ", " & Form5.stat_value6.Text & ", " & Form5.stat_value7.Text & ", " & Form5.stat_value8.Text & ", " & Form5.stat_value9.Text & ", " & Form5.stat_value10.Text & ", " & Form5.buyPrice.Text & ", " & Form5.SellPrice.Text & ", " & Form5.BuyCount.Text & ", " & Form5.MaxDurability.Text & ", " & Form5.duration.Text & ", " & Form5.block.Text & ", " & Form5.bonding.Text & ", " & Form5.spellid_1.Text & ", " & Form5.spelltrigger_1.Text & ", " & Form5.spellcharges_1.Text & ", " & Form5.spellcooldown_1.Text & ", " & Form5.spellid_2.Text & ", " & Form5.spelltrigger_2.Text & ", " & Form5.spellcharges_2.Text & ", " & Form5.spellcooldown_2.Text & ", " & Form5.spellid_3.Text & ", " & Form5.spelltrigger_3.Text & ", " & Form5.spellcharges_3.Text & ", " & Form5.spellcooldown_3.Text & ", " & Form5.spellid_4.Text & ", " & Form5.spelltrigger_4.Text & ", " & Form5.spellcharges_4.Text & ", " & Form5.spellcooldown_4.Text & ", " & Form5.spellid_5.Text & ", " & Form5.spelltrigger_5.Text & ", " & Form5.spellcharges_5.Text & ", " & Form5.spellcooldown_5.Text & ", " & Form5.FlagsExtra.Text & ", " & Form5.ContainerSlots.Text & ");"
@@ -58,37 +54,33 @@ Public Class Form3
     Private Sub Form3_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Label3.Text = Form5.itemname.Text & "-" & Form5.InventoryTypeName.Text & " .sql"
         Label5.Text = path
-        repqueryte = ReplaceQuery
-        insqueryte = InsertQuery
         sqloutput.Text = InsertQuery
     End Sub
 
     Private Sub sqlfile_Click(sender As Object, e As EventArgs) Handles sqlfile.Click
         On Error Resume Next
-        Dim sr As String
         Dim cleanName As String = Form5.itemname.Text
-        Dim Outputfile As String
+        Dim outputfolder As String
         For Each ch As Char In System.IO.Path.GetInvalidFileNameChars
             cleanName = cleanName.Replace(ch, "")
         Next
-        sr = "\GeneratedSQL\"
-        Outputfile = Application.StartupPath & sr
-        If My.Computer.FileSystem.DirectoryExists(Outputfile) Then
-            Process.Start(Outputfile)
+        outputfolder = path & "\"
+        If My.Computer.FileSystem.DirectoryExists(outputfolder) Then
+            Process.Start(outputfolder)
         Else
-            If Not System.IO.Directory.Exists(Outputfile) Then
-                System.IO.Directory.CreateDirectory(Outputfile)
+            If Not System.IO.Directory.Exists(outputfolder) Then
+                System.IO.Directory.CreateDirectory(outputfolder)
             End If
         End If
         Err.Clear()
-        Dim strfile As New System.IO.StreamWriter(Outputfile & cleanName & "-" & Form5.InventoryTypeName.Text & " .sql")
+        Dim strfile As New System.IO.StreamWriter(outputfolder & cleanName & "-" & Form5.InventoryTypeName.Text & " .sql")
         strfile.Write(sqloutput.Text)
         strfile.Close()
         If Err.Number <> 0 Then
-            MsgBox(cleanName & "-" & Form5.InventoryTypeName.Text & " .sql File could not be created in your : " & vbNewLine & Outputfile, MsgBoxStyle.Critical)
+            MsgBox(cleanName & "-" & Form5.InventoryTypeName.Text & " .sql File could not be created in your : " & vbNewLine & outputfolder, MsgBoxStyle.Critical)
             Exit Sub
         End If
-        MsgBox(cleanName & "-" & Form5.InventoryTypeName.Text & " .sql File Successfully created in your : " & vbNewLine & Outputfile & cleanName & "-" & Form5.InventoryTypeName.Text & " .sql")
+        MsgBox(cleanName & "-" & Form5.InventoryTypeName.Text & " .sql File Successfully created in your : " & vbNewLine & outputfolder & cleanName & "-" & Form5.InventoryTypeName.Text & " .sql")
     End Sub
 
     Private Sub sqlcode_Click(sender As Object, e As EventArgs) Handles sqlcode.Click
@@ -134,11 +126,9 @@ Public Class Form3
             Try
                 databaseconnection.Open()
 
-                Dim InsertQuery As String = Me.InsertQuery
-
                 Dim CMimport As MySqlCommand = ParameterCommand(InsertQuery, databaseconnection)
 
-                Dim dr As MySqlDataReader = CMimport.ExecuteReader
+                CMimport.ExecuteReader()
 
                 databaseconnection.Close()
                 MsgBox("Your Item '" & Form5.itemname.Text & "' Successfully Inserted into your database!", MsgBoxStyle.Information, "Successfully INSERTED")
@@ -155,8 +145,7 @@ Public Class Form3
 
                     Try
                         conn.Open()
-                        maxentry1 = "SELECT entry FROM item_template ORDER BY entry DESC LIMIT 1;" ' Query String that will return one value
-                        Dim maxentryplus1 As String = Convert.ToString(New MySqlCommand(maxentry1, conn).ExecuteScalar)
+                        Dim maxentryplus1 As String = Convert.ToString(New MySqlCommand("SELECT entry FROM item_template ORDER BY entry DESC LIMIT 1;", conn).ExecuteScalar)
                         Item_Information.entrymaxplus1.Text = maxentryplus1
                         Item_Information.Show()
                     Catch ex As MySqlException
@@ -214,11 +203,9 @@ Public Class Form3
             Try
                 databaseconnection.Open()
 
-                Dim ReplaceQuery As String = Me.ReplaceQuery
-
                 Dim CMimport As MySqlCommand = ParameterCommand(ReplaceQuery, databaseconnection)
 
-                Dim dr As MySqlDataReader = CMimport.ExecuteReader
+                CMimport.ExecuteReader()
 
                 databaseconnection.Close()
                 MsgBox("Your Item '" & Form5.itemname.Text & "' Successfully Replaced into your database!", MsgBoxStyle.Information, "Successfully REPLACED")
@@ -235,8 +222,7 @@ Public Class Form3
 
                     Try
                         conn.Open()
-                        maxentry1 = "SELECT entry FROM item_template ORDER BY entry DESC LIMIT 1;" ' Query String that will return one value
-                        Dim maxentryplus1 As String = Convert.ToString(New MySqlCommand(maxentry1, conn).ExecuteScalar)
+                        Dim maxentryplus1 As String = Convert.ToString(New MySqlCommand("SELECT entry FROM item_template ORDER BY entry DESC LIMIT 1;", conn).ExecuteScalar)
                         Item_Information.entrymaxplus1.Text = maxentryplus1
                         Item_Information.Show()
                     Catch ex As MySqlException
@@ -263,58 +249,54 @@ Public Class Form3
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         On Error Resume Next
-        Dim sr As String
         Dim cleanName As String = Form5.itemname.Text
-        Dim Outputfile As String
+        Dim outputfolder As String
         For Each ch As Char In System.IO.Path.GetInvalidFileNameChars
             cleanName = cleanName.Replace(ch, "")
         Next
-        sr = "\GeneratedSQL\"
-        Outputfile = Application.StartupPath & sr
-        If My.Computer.FileSystem.DirectoryExists(Outputfile) Then
-            Process.Start(Outputfile)
+        outputfolder = path & "\"
+        If My.Computer.FileSystem.DirectoryExists(outputfolder) Then
+            Process.Start(outputfolder)
         Else
-            If Not System.IO.Directory.Exists(Outputfile) Then
-                System.IO.Directory.CreateDirectory(Outputfile)
+            If Not System.IO.Directory.Exists(outputfolder) Then
+                System.IO.Directory.CreateDirectory(outputfolder)
             End If
         End If
         Err.Clear()
-        Dim strfile As New System.IO.StreamWriter(Outputfile & cleanName & "-" & Form5.InventoryTypeName.Text & " -CAN BE EXECUTED WITH ARMOR CREATOR SQL FUNCTION- .sql")
-        strfile.Write(repqueryte)
+        Dim strfile As New System.IO.StreamWriter(outputfolder & cleanName & "-" & Form5.InventoryTypeName.Text & " -CAN BE EXECUTED WITH ARMOR CREATOR SQL FUNCTION- .sql")
+        strfile.Write(ReplaceQuery)
         strfile.Close()
         If Err.Number <> 0 Then
-            MsgBox(cleanName & "-" & Form5.InventoryTypeName.Text & " .sql File could not be created in your : " & vbNewLine & Outputfile, MsgBoxStyle.Critical)
+            MsgBox(cleanName & "-" & Form5.InventoryTypeName.Text & " .sql File could not be created in your : " & vbNewLine & outputfolder, MsgBoxStyle.Critical)
             Exit Sub
         End If
-        MsgBox(cleanName & "-" & Form5.InventoryTypeName.Text & " .sql File Successfully created in your : " & vbNewLine & Outputfile & cleanName & "-" & Form5.InventoryTypeName.Text & " -CAN BE EXECUTED WITH ARMOR CREATOR SQL FUNCTION- .sql")
+        MsgBox(cleanName & "-" & Form5.InventoryTypeName.Text & " .sql File Successfully created in your : " & vbNewLine & outputfolder & cleanName & "-" & Form5.InventoryTypeName.Text & " -CAN BE EXECUTED WITH ARMOR CREATOR SQL FUNCTION- .sql")
     End Sub
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         On Error Resume Next
-        Dim sr As String
         Dim cleanName As String = Form5.itemname.Text
-        Dim Outputfile As String
+        Dim outputfolder As String
         For Each ch As Char In System.IO.Path.GetInvalidFileNameChars
             cleanName = cleanName.Replace(ch, "")
         Next
-        sr = "\GeneratedSQL\"
-        Outputfile = Application.StartupPath & sr
-        If My.Computer.FileSystem.DirectoryExists(Outputfile) Then
-            Process.Start(Outputfile)
+        outputfolder = path & "\"
+        If My.Computer.FileSystem.DirectoryExists(outputfolder) Then
+            Process.Start(outputfolder)
         Else
-            If Not System.IO.Directory.Exists(Outputfile) Then
-                System.IO.Directory.CreateDirectory(Outputfile)
+            If Not System.IO.Directory.Exists(outputfolder) Then
+                System.IO.Directory.CreateDirectory(outputfolder)
             End If
         End If
         Err.Clear()
-        Dim strfile As New System.IO.StreamWriter(Outputfile & cleanName & "-" & Form5.InventoryTypeName.Text & " -CAN BE EXECUTED WITH ARMOR CREATOR SQL FUNCTION- .sql")
-        strfile.Write(insqueryte)
+        Dim strfile As New System.IO.StreamWriter(outputfolder & cleanName & "-" & Form5.InventoryTypeName.Text & " -CAN BE EXECUTED WITH ARMOR CREATOR SQL FUNCTION- .sql")
+        strfile.Write(InsertQuery)
         strfile.Close()
         If Err.Number <> 0 Then
-            MsgBox(cleanName & "-" & Form5.InventoryTypeName.Text & " .sql File could not be created in your : " & vbNewLine & Outputfile, MsgBoxStyle.Critical)
+            MsgBox(cleanName & "-" & Form5.InventoryTypeName.Text & " .sql File could not be created in your : " & vbNewLine & outputfolder, MsgBoxStyle.Critical)
             Exit Sub
         End If
-        MsgBox(cleanName & "-" & Form5.InventoryTypeName.Text & " .sql File Successfully created in your : " & vbNewLine & Outputfile & cleanName & "-" & Form5.InventoryTypeName.Text & " -CAN BE EXECUTED WITH ARMOR CREATOR SQL FUNCTION- .sql")
+        MsgBox(cleanName & "-" & Form5.InventoryTypeName.Text & " .sql File Successfully created in your : " & vbNewLine & outputfolder & cleanName & "-" & Form5.InventoryTypeName.Text & " -CAN BE EXECUTED WITH ARMOR CREATOR SQL FUNCTION- .sql")
     End Sub
 
     Private Sub InfluenceButton10_Click(sender As Object, e As EventArgs) Handles InfluenceButton10.Click
