@@ -5,7 +5,6 @@ Public Class SettingsForm
         Dim LogsPath = System.Windows.Forms.Application.StartupPath & "\Config\Logs.txt"
         If InfluenceCheckBox1.Checked = True Then
             Dim fci As New FileInfo(LogsPath)
-            Dim Exists As Boolean = fci.Exists
             If fci.Exists Then
                 Dim FilelenghtK As Double = fci.Length / 1024
                 ' The text box value is converted to a number for this comparison. For example,
@@ -81,13 +80,8 @@ Public Class SettingsForm
             InfluenceCheckBox1.Checked = True
         End If
 
-        Dim Checked As String
         HeadAndBody = UpdateLine.Split(Separator, StringSplitOptions.None)
-        Dim Head = CStr(UpdateLine(0))
-        Dim Body = HeadAndBody(1)
-
-        Checked = Body
-        Checked = Checked.Replace(" ", "")
+        Dim Checked As String = HeadAndBody(1).Replace(" ", "")
         If Checked = "1" Then
             InfluenceCheckBox2.Checked = True
         End If
