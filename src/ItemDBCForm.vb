@@ -10,7 +10,7 @@ Public Class itemdbcform
     ''' Built once, when the form is created, from Form1's text boxes at that moment; later edits
     ''' there do not reach this connection, unlike the one built in Button3_Click.
     ''' </summary>
-    Private connectionoverall As New MySqlConnection("server=" & Form1.InfluenceTextBox30.Text & ";Port=" & Form1.InfluenceTextBox31.Text & "; user id=" & Form1.InfluenceTextBox32.Text & "; password=" & Form1.InfluenceTextBox33.Text & "; database=" & Form1.InfluenceTextBox34.Text & "" & "")
+    Private connectionoverall As New MySqlConnection("server=" & Form1.InfluenceTextBox30.Text & ";Port=" & Form1.InfluenceTextBox31.Text & "; user id=" & Form1.InfluenceTextBox32.Text & "; password=" & Form1.InfluenceTextBox33.Text & "; database=" & Form1.InfluenceTextBox34.Text)
 
     Dim pathdbc As String = Application.StartupPath & "\PATCH\item.csv.dbc"
     Dim pathcsv As String = Application.StartupPath & "\PATCH\item.csv"
@@ -38,22 +38,22 @@ Public Class itemdbcform
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
 
 
-        Dim connectionmysql As New MySqlConnection("server=" & Form1.InfluenceTextBox30.Text & ";Port=" & Form1.InfluenceTextBox31.Text & "; user id=" & Form1.InfluenceTextBox32.Text & "; password=" & Form1.InfluenceTextBox33.Text & "; database=" & Form1.InfluenceTextBox34.Text & "" & "")
+        Dim connectionmysql As New MySqlConnection("server=" & Form1.InfluenceTextBox30.Text & ";Port=" & Form1.InfluenceTextBox31.Text & "; user id=" & Form1.InfluenceTextBox32.Text & "; password=" & Form1.InfluenceTextBox33.Text & "; database=" & Form1.InfluenceTextBox34.Text)
 
-        Dim MySql As String
+        Dim connectionstate As String
 
         Try
             connectionmysql.Open()
-            MySql = "Connection Available."
+            connectionstate = "Connection Available."
         Catch ex As MySqlException
 
-            MySql = "Connection Unvailable."
+            connectionstate = "Connection Unvailable."
 
         End Try
         connectionmysql.Dispose()
 
         MsgBox("In Order to Create a Custom Patch for your server you need to follow this steps :" & vbCrLf & vbCrLf _
-         & "1. Checking connection to your database :" + MySql _
+         & "1. Checking connection to your database :" + connectionstate _
          & vbCrLf & "2. Click Database Button on this form" & vbCrLf & "3. Click Item.DBC" & vbCrLf & "You can find your item.dbc by clicking Open File Location Button" & vbCrLf & "In Order to create a patch follow this steps :" & vbCrLf _
          & vbCrLf & "1. click on Open MPQEditor.exe than click NEW MPQ " & vbCrLf & "2. Pick whatever name for your patch, let's say Patch-A.MPQ than keep nexting till finish" & vbCrLf & "3. Now just click New Folder name it DBFilesClient and open that new folder" & vbCrLf & "Now drag the generated Item.DBC inside it and you're done.")
 
@@ -78,7 +78,7 @@ Public Class itemdbcform
 
 
             ' Only rows with entry above 54857 are loaded, in this column order.
-            Dim mySqlAdapter5 As New MySqlDataAdapter("SELECT " & vbCrLf &
+            Dim mySqlAdapter As New MySqlDataAdapter("SELECT " & vbCrLf &
 "`item_template`.entry," & vbCrLf &
 "`item_template`.class," & vbCrLf &
 "`item_template`.subclass," & vbCrLf &
@@ -92,7 +92,7 @@ Public Class itemdbcform
             Dim itemsdbc As New DataTable
 
             ' Fill opens the connection if it is closed and closes it again afterwards.
-            mySqlAdapter5.Fill(itemsdbc)
+            mySqlAdapter.Fill(itemsdbc)
 
             Label1.Text = "Please Wait..."
             Label1.ForeColor = Color.Yellow
