@@ -14,9 +14,8 @@ Public Class Form6
         Dim request As HttpWebRequest = WebRequest.Create("http://downloads.example/ac/DwLink.txt")
         Dim response As HttpWebResponse = request.GetResponse()
         Dim reader As StreamReader = New StreamReader(response.GetResponseStream)
-        Dim aa = reader.ReadToEnd()
+        InfluenceTextBox1.Text = reader.ReadToEnd()
         response.Close()
-        InfluenceTextBox1.Text = aa
     End Sub
 
     Private Sub InfluenceButton2_Click(sender As Object, e As EventArgs) Handles InfluenceButton2.Click

@@ -531,8 +531,7 @@ Public Class preview
     Private Sub preview_MouseEnter(sender As Object, e As EventArgs) Handles Me.MouseEnter
         ' 2B2B2B is 43,43,43, the same as the form's BackColor and the page's bgcolor, so the
         ' browser blends with the window around it.
-        Dim colacode As String = "#2B2B2B"
-        GeckoWebBrowser1.BackColor = System.Drawing.ColorTranslator.FromHtml(colacode)
+        GeckoWebBrowser1.BackColor = System.Drawing.ColorTranslator.FromHtml("#2B2B2B")
     End Sub
     Private Sub PictureBox48_Click(sender As Object, e As EventArgs)
         Me.WindowState = FormWindowState.Minimized
