@@ -78,7 +78,7 @@ Partial Class Form1
         Me.InfluenceTextBox33 = New Armor_Creator.InfluenceTextBox()
         Me.Label20 = New System.Windows.Forms.Label()
         Me.InfluenceTextBox34 = New Armor_Creator.InfluenceTextBox()
-        Me.opencentes = New System.Windows.Forms.Label()
+        Me.quotemark = New System.Windows.Forms.Label()
         Me.resultbutton = New System.Windows.Forms.Button()
         Me.sqlbutton = New System.Windows.Forms.Button()
         Me.previewbutton = New System.Windows.Forms.Button()
@@ -571,14 +571,14 @@ Partial Class Form1
         Me.InfluenceTextBox34.TabIndex = 58
         Me.InfluenceTextBox34.Text = "world"
         '
-        'opencentes
+        'quotemark
         '
-        Me.opencentes.Location = New System.Drawing.Point(605, 147)
-        Me.opencentes.Name = "opencentes"
-        Me.opencentes.Size = New System.Drawing.Size(10, 13)
-        Me.opencentes.TabIndex = 59
-        Me.opencentes.Text = "'"
-        Me.opencentes.Visible = False
+        Me.quotemark.Location = New System.Drawing.Point(605, 147)
+        Me.quotemark.Name = "quotemark"
+        Me.quotemark.Size = New System.Drawing.Size(10, 13)
+        Me.quotemark.TabIndex = 59
+        Me.quotemark.Text = "'"
+        Me.quotemark.Visible = False
         '
         'resultbutton
         '
@@ -655,7 +655,7 @@ Partial Class Form1
         Me.Controls.Add(Me.previewbutton)
         Me.Controls.Add(Me.sqlbutton)
         Me.Controls.Add(Me.resultbutton)
-        Me.Controls.Add(Me.opencentes)
+        Me.Controls.Add(Me.quotemark)
         Me.Controls.Add(Me.InfluenceTextBox34)
         Me.Controls.Add(Me.Label20)
         Me.Controls.Add(Me.InfluenceTextBox33)
@@ -784,7 +784,7 @@ Partial Class Form1
     Friend WithEvents InfluenceTextBox33 As Armor_Creator.InfluenceTextBox
     Friend WithEvents Label20 As System.Windows.Forms.Label
     Friend WithEvents InfluenceTextBox34 As Armor_Creator.InfluenceTextBox
-    Friend WithEvents opencentes As System.Windows.Forms.Label
+    Friend WithEvents quotemark As System.Windows.Forms.Label
     Friend WithEvents resultbutton As System.Windows.Forms.Button
     Friend WithEvents sqlbutton As System.Windows.Forms.Button
     Friend WithEvents previewbutton As System.Windows.Forms.Button
